@@ -1,0 +1,3 @@
+Public Class Justhideshow_HowToUse
+
+End Class

@@ -15,7 +15,12 @@ Public Class JusthideshowMain
         End If
         ' Setting Normal replaces every attribute, so read-only, system and archive flags are
         ' cleared as well as hidden.
-        IO.File.SetAttributes(TextBox1.Text, IO.FileAttributes.Normal)
+        Try
+            IO.File.SetAttributes(TextBox1.Text, IO.FileAttributes.Normal)
+        Catch ex As Exception
+            MsgBox(ex.Message, +MsgBoxStyle.Critical, )
+            Exit Sub
+        End Try
         MsgBox("Showing file completed", +MsgBoxStyle.Information, )
     End Sub
 
@@ -26,7 +31,12 @@ Public Class JusthideshowMain
         End If
         ' Hidden replaces the file's attributes instead of adding to them, so any read-only or
         ' archive flag is dropped.
-        IO.File.SetAttributes(TextBox1.Text, IO.FileAttributes.Hidden)
+        Try
+            IO.File.SetAttributes(TextBox1.Text, IO.FileAttributes.Hidden)
+        Catch ex As Exception
+            MsgBox(ex.Message, +MsgBoxStyle.Critical, )
+            Exit Sub
+        End Try
         MsgBox("Hidding file completed", +MsgBoxStyle.Information, )
     End Sub
 

@@ -82,6 +82,9 @@ Public Class JusthideshowTests
         Main.Controls("TextBox1").Text = FileName
         Assert.Equal(expected, Message(Click(button)))
         Assert.False(IsReadOnly())
+
+        Main.Controls("TextBox1").Text = FileName & ".missing"
+        Assert.Contains(FileName & ".missing", Message(Click(button)))
     End Sub
 
     <Theory>

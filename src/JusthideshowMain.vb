@@ -10,7 +10,7 @@ Public Class JusthideshowMain
 
     Private Sub ShowButton_Click(sender As System.Object, e As System.EventArgs) Handles ShowButton.Click
         If TextBox1.Text = "" Then
-            MsgBox("No file selected", +MsgBoxStyle.Information, )
+            MsgBox("No file selected", MsgBoxStyle.Information)
             Exit Sub
         End If
         ' Setting Normal replaces every attribute, so read-only, system and archive flags are
@@ -18,15 +18,15 @@ Public Class JusthideshowMain
         Try
             IO.File.SetAttributes(TextBox1.Text, IO.FileAttributes.Normal)
         Catch ex As Exception
-            MsgBox(ex.Message, +MsgBoxStyle.Critical, )
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try
-        MsgBox("Showing file completed", +MsgBoxStyle.Information, )
+        MsgBox("Showing file completed", MsgBoxStyle.Information)
     End Sub
 
     Private Sub HideButton_Click(sender As System.Object, e As System.EventArgs) Handles HideButton.Click
         If TextBox1.Text = "" Then
-            MsgBox("No file selected", +MsgBoxStyle.Information, )
+            MsgBox("No file selected", MsgBoxStyle.Information)
             Exit Sub
         End If
         ' Hidden replaces the file's attributes instead of adding to them, so any read-only or
@@ -34,10 +34,10 @@ Public Class JusthideshowMain
         Try
             IO.File.SetAttributes(TextBox1.Text, IO.FileAttributes.Hidden)
         Catch ex As Exception
-            MsgBox(ex.Message, +MsgBoxStyle.Critical, )
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try
-        MsgBox("Hidding file completed", +MsgBoxStyle.Information, )
+        MsgBox("Hidding file completed", MsgBoxStyle.Information)
     End Sub
 
     Private Sub AboutButton_Click(sender As System.Object, e As System.EventArgs) Handles AboutButton.Click
